@@ -125,7 +125,7 @@ Public Class frm_Signature
             Ink1.LayoutTransform = oTransform
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
