@@ -140,13 +140,12 @@ Public Class frm_Signature
 
     Private Sub Fenster_UntenRechts()
         Try
-            ' Hoehe holds the screen width and Breite the height; the first entry of AllScreens is
-            ' used.
+            ' The first entry of AllScreens is used.
             Dim screen As System.Windows.Forms.Screen = Windows.Forms.Screen.AllScreens(0)
-            Dim Hoehe As Integer = screen.Bounds.Width
-            Dim Breite As Integer = screen.Bounds.Height
-            Me.Left = Hoehe - Me.Width
-            Me.Top = Breite - Me.Height
+            Dim Breite As Integer = screen.Bounds.Width
+            Dim Hoehe As Integer = screen.Bounds.Height
+            Me.Left = Breite - Me.Width
+            Me.Top = Hoehe - Me.Height
 
         Catch ex As Exception
         End Try
@@ -154,10 +153,10 @@ Public Class frm_Signature
     Private Sub Fenster_UntenLinks()
         Try
             Dim screen As System.Windows.Forms.Screen = Windows.Forms.Screen.AllScreens(0)
-            Dim Hoehe As Integer = screen.Bounds.Width
-            Dim Breite As Integer = screen.Bounds.Height
+            Dim Breite As Integer = screen.Bounds.Width
+            Dim Hoehe As Integer = screen.Bounds.Height
             Me.Left = 0
-            Me.Top = Breite - Me.Height
+            Me.Top = Hoehe - Me.Height
 
         Catch ex As Exception
         End Try
