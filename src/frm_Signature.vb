@@ -153,7 +153,6 @@ Public Class frm_Signature
     Private Sub Fenster_UntenLinks()
         Try
             Dim screen As System.Windows.Forms.Screen = Windows.Forms.Screen.AllScreens(0)
-            Dim Breite As Integer = screen.Bounds.Width
             Dim Hoehe As Integer = screen.Bounds.Height
             Me.Left = 0
             Me.Top = Hoehe - Me.Height
